@@ -183,4 +183,15 @@ Partial Public Class frmMain
         c554084a4caa5111864eaabfb1a8f548b.SubItems.Add(CurrentButtonItem)
     End Sub
 
+    ''' <summary>
+    ''' Handles every category entry. The clicked entry is known only by its sender: its caption
+    ''' and name are kept, and it is added to the list as a row whose key is the name.
+    ''' </summary>
+    Private Sub c87773ecc4d155c0fadc02ee502aa85be(sender As Object, e As EventArgs)
+        Dim ClickedButtonItem As ButtonItem = CType(sender, ButtonItem)
+        cStr_SystemItemName = ClickedButtonItem.Text
+        cStr_SystemItemCLASSID = ClickedButtonItem.Name
+        tabControl.Items.Add(cStr_SystemItemCLASSID, cStr_SystemItemName, -1)
+    End Sub
+
 End Class

@@ -25,6 +25,14 @@ Partial Public Class frmMain
     Dim cBitmap_NewMyComputerIcon As Bitmap = W8MPCL.MyClsIcon.ExtractIcons(System.Environment.SystemDirectory _
                                                                     & MyInfo.Msg(커맨드미출력), 2, False).ToBitmap
     Dim cbln_btiDISClicked As Boolean = False 'Clicked True, UnClicked False
+    Private bFormLoaded As Boolean = False
+    Const cStr_RegistryKey As String = "Software\ComputerManager"
+
+    Enum EnumAddedLocation
+        ThisPC
+        ControlPanel
+        Desktop
+    End Enum
 #End Region
 
     Public Sub New()
@@ -32,6 +40,44 @@ Partial Public Class frmMain
     End Sub
 
 #Region "Private Functions"
+    ''' <summary>
+    ''' Adds a location to the filter combo box, shown under name and ticked when checked; its
+    ''' check box keeps path.
+    ''' </summary>
+    Private Sub AddSearchLocation(path As String, name As String, checked As Boolean)
+        ccbFilters.Items.Add(name)
+        With ccbFilters.CheckBoxItems(ccbFilters.Items.Count - 1)
+            .Checked = checked
+            .Tag = path
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Adds, unticked, each location saved under the program's registry key (value name =
+    ''' location name, value = path).
+    ''' </summary>
+    Private Sub LoadSearchLocations()
+        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(cStr_RegistryKey & "\SearchLocations")
+            If key Is Nothing Then Return
+            For Each name As String In key.GetValueNames()
+                AddSearchLocation(CStr(key.GetValue(name)), name, False)
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Gives each location in the filter combo box the state saved for it (1 ticked, 0 not). A
+    ''' location with nothing saved keeps its state.
+    ''' </summary>
+    Private Sub LoadSettings()
+        Using key As RegistryKey = Registry.CurrentUser.OpenSubKey(cStr_RegistryKey & "\Settings")
+            If key Is Nothing Then Return
+            For Each location As CheckBox In ccbFilters.CheckBoxItems
+                Dim state As Object = key.GetValue(location.Text)
+                If state IsNot Nothing Then location.Checked = (CInt(state) = 1)
+            Next
+        End Using
+    End Sub
 #End Region
 
 End Class

@@ -1,0 +1,96 @@
+' Stand-in for W8MPCL, an outside library that no registry serves.
+' It holds only the members that ComputerManager calls.
+Imports System.Diagnostics
+
+Namespace W8MPCL
+
+    Public Class MyClsIcon
+        ''' <summary>
+        ''' The index-th icon of file, 32 px when large, else 16 px. An icon file holds one icon, at
+        ''' index 0; where file holds no icon that can be read here, a blank icon of that size.
+        ''' </summary>
+        Public Shared Function ExtractIcons(file As String, index As Integer, large As Boolean) As Icon
+            Dim size As Integer = If(large, 32, 16)
+            If index = 0 AndAlso IO.File.Exists(file) Then
+                Try
+                    Return New Icon(file, size, size)
+                Catch ex As ArgumentException
+                End Try
+            End If
+            Using blank As New Bitmap(size, size)
+                Return Icon.FromHandle(blank.GetHicon())
+            End Using
+        End Function
+    End Class
+
+    Public Class DetectWindowsVersion
+        ''' <summary>True on Windows 8 (6.2) or later, and on Unix, where Mono's Windows Forms stands in for Windows.</summary>
+        Public Shared Function WindowsVersionOK() As Boolean
+            Dim os As OperatingSystem = Environment.OSVersion
+            Return os.Platform = PlatformID.Unix OrElse
+                (os.Platform = PlatformID.Win32NT AndAlso os.Version >= New Version(6, 2))
+        End Function
+    End Class
+
+    Public Class InstanceRunning
+        ''' <summary>True when another process of this program (same process name) is running.</summary>
+        Public Shared Function InstanceRunning() As Boolean
+            Dim current As Process = Process.GetCurrentProcess()
+            If Process.GetProcessesByName(current.ProcessName).Length > 1 Then Return True
+            ' Under Mono another instance goes by the runtime's name: its command line starts the
+            ' runtime and names the program.
+            For Each other As Process In Process.GetProcesses()
+                Try
+                    Dim arguments As String() = IO.File.ReadAllText("/proc/" & other.Id & "/cmdline").Split(ChrW(0))
+                    If other.Id <> current.Id AndAlso IO.Path.GetFileName(arguments(0)).StartsWith("mono") AndAlso
+                        arguments.Any(Function(argument) IO.Path.GetFileName(argument) = current.ProcessName & ".exe") Then Return True
+                Catch ex As IO.IOException
+                End Try
+            Next
+            Return False
+        End Function
+    End Class
+
+    Public Class RegisterPWDOK
+        ''' <summary>
+        ''' Set only by a test's own call, so that tests begin behind the registration check.
+        ''' Nothing in the program sets it.
+        ''' </summary>
+        Public Shared Property PassedForTests As Boolean
+
+        ''' <summary>
+        ''' The registration check. No key exists for this copy: it shows the registration prompt
+        ''' and answers False.
+        ''' </summary>
+        Public Shared Function RegisteredAndPasswordOK(owner As IWin32Window) As Boolean
+            If PassedForTests Then Return True
+            MessageBox.Show(owner, "This copy is not registered.", "Registration", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Return False
+        End Function
+    End Class
+
+    Public Class DotNetBarColorSchemeType
+        Public Shared Sub SetDotNetBarColorSchemeStyle(manager As DevComponents.DotNetBar.StyleManager)
+        End Sub
+    End Class
+
+    Public Class CreateDevContextMenu
+        Public Sub New(list As ListView, panel As DevComponents.DotNetBar.ItemPanel, extra As Object, commands As DevComponents.DotNetBar.ButtonItem())
+        End Sub
+
+        Public Sub ContextMenuFromItemPanelForListViewItem()
+        End Sub
+    End Class
+
+    Public Class ShowHelpTip
+        Public Shared Sub BalloonTip_BalloonDisplaying(sender As Object, e As EventArgs)
+        End Sub
+    End Class
+
+    Public Class GetClassInfoFromClassID
+        Public Shared Function GetClassName(classID As String) As String
+            Return Nothing
+        End Function
+    End Class
+
+End Namespace
