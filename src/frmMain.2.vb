@@ -60,16 +60,16 @@ Partial Class frmMain
         End If
         W8MPCL.DotNetBarColorSchemeType.SetDotNetBarColorSchemeStyle(New DevComponents.DotNetBar.StyleManager())
         ' Only these three commands are passed to the list view's context menu, in this order.
-        menuItems = New DevComponents.DotNetBar.ButtonItem() {cmcbDelete, cmcbOpenAsAdmin, cmcbCopy}
-        contextMenu = New W8MPCL.CreateDevContextMenu(cl, ItemPanel1, Nothing, menuItems)
+        menuItems = New DevComponents.DotNetBar.ButtonItem() {ButtonItem30, ButtonItem2, ButtonItem8}
+        contextMenu = New W8MPCL.CreateDevContextMenu(tabControl, topPanel, Nothing, menuItems)
         contextMenu.ContextMenuFromItemPanelForListViewItem()
         helpText = ""
-        balShowOutput.SetBalloonCaption(pbAbout, "")
-        balShowOutput.SetBalloonText(pbAbout, helpText)
+        BalloonTip1.SetBalloonCaption(PictureBox3, "")
+        BalloonTip1.SetBalloonText(PictureBox3, helpText)
         ' Added once per form instance, because Load runs once for each form.
-        AddHandler balShowOutput.BalloonDisplaying, AddressOf W8MPCL.ShowHelpTip.BalloonTip_BalloonDisplaying
+        AddHandler BalloonTip1.BalloonDisplaying, AddressOf W8MPCL.ShowHelpTip.BalloonTip_BalloonDisplaying
         ' Long location names are cut off with an ellipsis instead of overflowing the check box.
-        ckbxSearchLocations.CheckBoxProperties.AutoEllipsis = True
+        ccbFilters.CheckBoxProperties.AutoEllipsis = True
         ' The three built-in locations are added before LoadSearchLocations, and only ThisPC is
         ' passed True.
         AddSearchLocation("", EnumAddedLocation.ThisPC.ToString(), True)

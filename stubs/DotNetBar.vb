@@ -105,17 +105,52 @@ Namespace DevComponents.DotNetBar
 
     Public Class StyleManager
         Inherits Component
+
+        ''' <summary>The colour that the styled controls take.</summary>
+        Public Property ColorScheme As Color
     End Class
 
+    ''' <summary>
+    ''' Keeps a caption and a text for each control; when the mouse rests on that control it raises
+    ''' BalloonDisplaying and then shows them in a balloon.
+    ''' </summary>
     Public Class BalloonTip
         Inherits Component
 
         Public Event BalloonDisplaying As EventHandler
 
+        ''' <summary>The icon shown beside the caption; a BalloonDisplaying handler may set it.</summary>
+        Public Property CaptionIcon As ToolTipIcon
+
+        Private ReadOnly captions As New Dictionary(Of Control, String)
+        Private ReadOnly texts As New Dictionary(Of Control, String)
+        Private ReadOnly balloon As New ToolTip With {.IsBalloon = True}
+
         Public Sub SetBalloonCaption(control As Control, caption As String)
+            Watch(control)
+            captions(control) = caption
         End Sub
 
         Public Sub SetBalloonText(control As Control, text As String)
+            Watch(control)
+            texts(control) = text
+        End Sub
+
+        Private Sub Watch(control As Control)
+            If Not captions.ContainsKey(control) AndAlso Not texts.ContainsKey(control) Then
+                AddHandler control.MouseHover, AddressOf ShowBalloon
+            End If
+        End Sub
+
+        Private Sub ShowBalloon(sender As Object, e As EventArgs)
+            Dim control As Control = CType(sender, Control)
+            Dim caption As String = "", text As String = ""
+            RaiseEvent BalloonDisplaying(Me, EventArgs.Empty)
+            captions.TryGetValue(control, caption)
+            texts.TryGetValue(control, text)
+            balloon.ToolTipTitle = If(caption, "")
+            balloon.ToolTipIcon = CaptionIcon
+            balloon.Show(If(text, ""), control, control.Width \ 2, control.Height)
         End Sub
     End Class
 

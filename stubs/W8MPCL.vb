@@ -1,6 +1,8 @@
 ' Stand-in for W8MPCL, an outside library that no registry serves.
 ' It holds only the members that ComputerManager calls.
+Imports System.ComponentModel
 Imports System.Diagnostics
+Imports DevComponents.DotNetBar
 
 Namespace W8MPCL
 
@@ -70,20 +72,43 @@ Namespace W8MPCL
     End Class
 
     Public Class DotNetBarColorSchemeType
-        Public Shared Sub SetDotNetBarColorSchemeStyle(manager As DevComponents.DotNetBar.StyleManager)
+        ''' <summary>Gives the style manager the desktop's colour scheme.</summary>
+        Public Shared Sub SetDotNetBarColorSchemeStyle(manager As StyleManager)
+            manager.ColorScheme = SystemColors.Highlight
         End Sub
     End Class
 
+    ''' <summary>
+    ''' Right-clicking a row of the list opens a menu of the commands, in their order, with their
+    ''' text and image; choosing one raises that command's Click. Where there is no row, no menu opens.
+    ''' </summary>
     Public Class CreateDevContextMenu
-        Public Sub New(list As ListView, panel As DevComponents.DotNetBar.ItemPanel, extra As Object, commands As DevComponents.DotNetBar.ButtonItem())
+        Private ReadOnly list As ListView
+        Private ReadOnly commands As ButtonItem()
+
+        ''' <param name="extra">No caller passes one; Nothing means none.</param>
+        Public Sub New(list As ListView, panel As ItemPanel, extra As Object, commands As ButtonItem())
+            Me.list = list
+            Me.commands = commands
         End Sub
 
         Public Sub ContextMenuFromItemPanelForListViewItem()
+            Dim menu As New ContextMenuStrip()
+            For Each command As ButtonItem In commands
+                menu.Items.Add(command.Text, command.Image, Sub() command.PerformClick())
+            Next
+            AddHandler menu.Opening, Sub(sender As Object, e As CancelEventArgs)
+                                         Dim point As Point = list.PointToClient(Cursor.Position)
+                                         e.Cancel = list.GetItemAt(point.X, point.Y) Is Nothing
+                                     End Sub
+            list.ContextMenuStrip = menu
         End Sub
     End Class
 
     Public Class ShowHelpTip
+        ''' <summary>Gives each help balloon that is about to show the information icon beside its caption.</summary>
         Public Shared Sub BalloonTip_BalloonDisplaying(sender As Object, e As EventArgs)
+            CType(sender, BalloonTip).CaptionIcon = ToolTipIcon.Info
         End Sub
     End Class
 

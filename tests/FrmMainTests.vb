@@ -1,3 +1,6 @@
+' Mono's Windows Forms is set up once per process and is not safe for forms built on two threads at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class FrmMainTests
 
     <Fact>
