@@ -92,6 +92,11 @@ Namespace DevComponents.DotNetBar
         Public Property MenuVisibility As eMenuVisibility
     End Class
 
+    ''' <summary>
+    ''' Shows its Items one under another, ItemSpacing apart, a line opening each new group: a
+    ''' ButtonItem as a button with its text, image and tooltip, a TextBoxItem as an editable box
+    ''' with its custom button where that is visible, a ControlContainerItem as its Control.
+    ''' </summary>
     Public Class ItemPanel
         Inherits Panel
 
@@ -101,6 +106,61 @@ Namespace DevComponents.DotNetBar
         Public Property ItemSpacing As Integer
         Public Property LayoutOrientation As eOrientation
         Public Property Style As eDotNetBarStyle
+
+        Private ReadOnly itemTips As New ToolTip With {.ShowAlways = True}
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Dim top As Integer = ItemSpacing
+            For Each item As BaseItem In Items
+                If item.BeginGroup Then
+                    Controls.Add(New Label With {.BorderStyle = BorderStyle.Fixed3D,
+                        .Bounds = New Rectangle(ItemSpacing, top, Width - 2 * ItemSpacing, 2)})
+                    top += 2 + ItemSpacing
+                End If
+                Dim itemControl As Control = CreateItemControl(item)
+                itemControl.Location = New Point(ItemSpacing, top)
+                itemControl.Width = Width - 2 * ItemSpacing
+                Controls.Add(itemControl)
+                top = itemControl.Bottom + ItemSpacing
+            Next
+        End Sub
+
+        Private Function CreateItemControl(item As BaseItem) As Control
+            If TypeOf item Is ControlContainerItem Then Return CType(item, ControlContainerItem).Control
+            If TypeOf item Is TextBoxItem Then
+                Dim settings As TextBoxItemButton = CType(item, TextBoxItem).ButtonCustom
+                Dim box As New Panel With {.Height = 24}
+                box.Controls.Add(New TextBox With {.Dock = DockStyle.Fill})
+                If settings.Visible Then box.Controls.Add(New Button With {.Text = settings.Text, .Dock = DockStyle.Right, .Width = 60})
+                Return box
+            End If
+            Dim buttonItem As ButtonItem = CType(item, ButtonItem)
+            Dim button As New Button With {.Text = buttonItem.Text, .Image = buttonItem.Image, .Height = 24,
+                .ForeColor = buttonItem.ForeColor, .Cursor = buttonItem.Cursor, .FlatStyle = FlatStyle.Flat,
+                .TextImageRelation = TextImageRelation.ImageBeforeText, .ImageAlign = ContentAlignment.MiddleLeft,
+                .TextAlign = ContentAlignment.MiddleLeft}
+            button.FlatAppearance.BorderSize = 0
+            itemTips.SetToolTip(button, buttonItem.Tooltip)
+            AddHandler button.Click, Sub() ClickButtonItem(buttonItem, button)
+            Return button
+        End Function
+
+        ''' <summary>
+        ''' Raises the item's Click; an item with AutoExpandOnClick drops its SubItems down as a
+        ''' menu instead, and choosing an entry raises that entry's Click.
+        ''' </summary>
+        Private Sub ClickButtonItem(item As ButtonItem, button As Button)
+            If Not item.AutoExpandOnClick Then
+                item.PerformClick()
+                Return
+            End If
+            Dim menu As New ContextMenuStrip()
+            For Each subItem As ButtonItem In item.SubItems
+                menu.Items.Add(New ToolStripMenuItem(subItem.Text, subItem.Image, Sub() subItem.PerformClick()))
+            Next
+            menu.Show(button, 0, button.Height)
+        End Sub
     End Class
 
     Public Class StyleManager
@@ -124,7 +184,7 @@ Namespace DevComponents.DotNetBar
 
         Private ReadOnly captions As New Dictionary(Of Control, String)
         Private ReadOnly texts As New Dictionary(Of Control, String)
-        Private ReadOnly balloon As New ToolTip With {.IsBalloon = True}
+        Private ReadOnly balloon As New ToolTip With {.IsBalloon = True, .ShowAlways = True}
 
         Public Sub SetBalloonCaption(control As Control, caption As String)
             Watch(control)

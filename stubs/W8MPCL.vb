@@ -3,6 +3,7 @@
 Imports System.ComponentModel
 Imports System.Diagnostics
 Imports DevComponents.DotNetBar
+Imports Microsoft.Win32
 
 Namespace W8MPCL
 
@@ -113,8 +114,14 @@ Namespace W8MPCL
     End Class
 
     Public Class GetClassInfoFromClassID
+        ''' <summary>
+        ''' The name registered for that class: the default value of HKEY_CLASSES_ROOT\CLSID\classID,
+        ''' Nothing where the class is not registered.
+        ''' </summary>
         Public Shared Function GetClassName(classID As String) As String
-            Return Nothing
+            Using key As RegistryKey = Registry.ClassesRoot.OpenSubKey("CLSID\" & classID)
+                Return If(key Is Nothing, Nothing, CStr(key.GetValue("")))
+            End Using
         End Function
     End Class
 
