@@ -14,15 +14,14 @@ Namespace W8MPCL
         ''' </summary>
         Public Shared Function ExtractIcons(file As String, index As Integer, large As Boolean) As Icon
             Dim size As Integer = If(large, 32, 16)
+            Dim image As New Bitmap(size, size)
             If index = 0 AndAlso IO.File.Exists(file) Then
                 Try
-                    Return New Icon(file, size, size)
+                    image = New Bitmap(New Icon(file, size, size).ToBitmap(), size, size)
                 Catch ex As ArgumentException
                 End Try
             End If
-            Using blank As New Bitmap(size, size)
-                Return Icon.FromHandle(blank.GetHicon())
-            End Using
+            Return Icon.FromHandle(image.GetHicon())
         End Function
     End Class
 
