@@ -204,7 +204,7 @@ Namespace DevComponents.DotNetBar
 
         Private Sub ShowBalloon(sender As Object, e As EventArgs)
             Dim control As Control = CType(sender, Control)
-            Dim caption As String = "", text As String = ""
+            Dim caption As String = Nothing, text As String = Nothing
             RaiseEvent BalloonDisplaying(Me, EventArgs.Empty)
             captions.TryGetValue(control, caption)
             texts.TryGetValue(control, text)
