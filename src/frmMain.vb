@@ -1,7 +1,7 @@
 Imports System.Security.Permissions
 Imports System.Windows.Forms
 Imports System.Runtime.InteropServices
-Imports CheckBoxComboBox.Forms
+Imports PresentationControls
 Imports Microsoft.Win32
 Imports DevComponents
 
