@@ -79,7 +79,7 @@ Partial Class frmMain
         ' Runs after all locations are in the combo box.
         LoadSettings()
         ' The category menu drops down from the side panel's "Analyze list" button.
-        c554084a4caa5111864eaabfb1a8f548b = ButtonItem4
+        btiCategoryMenu = ButtonItem4
         LoadCategoryMenuItems()
         ' Set only after every step above has finished, so it stays False for the whole of loading
         ' and is never set when End is reached.
