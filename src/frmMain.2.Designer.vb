@@ -7,13 +7,13 @@ Partial Class frmMain
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim ComputerProperty1 As PresentationControls.CheckBoxProperties = New PresentationControls.CheckBoxProperties
+        Dim CheckBoxProperties1 As PresentationControls.CheckBoxProperties = New PresentationControls.CheckBoxProperties
         Dim ListViewGroup9 As System.Windows.Forms.ListViewGroup = New System.Windows.Forms.ListViewGroup("General information", System.Windows.Forms.HorizontalAlignment.Left)
         Dim ListViewGroup10 As System.Windows.Forms.ListViewGroup = New System.Windows.Forms.ListViewGroup("Network information", System.Windows.Forms.HorizontalAlignment.Left)
         Dim ListViewGroup11 As System.Windows.Forms.ListViewGroup = New System.Windows.Forms.ListViewGroup("Thermometric Conditions", System.Windows.Forms.HorizontalAlignment.Left)
         Dim ListViewGroup12 As System.Windows.Forms.ListViewGroup = New System.Windows.Forms.ListViewGroup("Switch Information", System.Windows.Forms.HorizontalAlignment.Left)
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
-        Me.tabControl = New System.Windows.Forms.ListView
+        Me.ComputerList = New System.Windows.Forms.ListView
         Me.ColumnHeader1 = CType(New System.Windows.Forms.ColumnHeader, System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader2 = CType(New System.Windows.Forms.ColumnHeader, System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader8 = CType(New System.Windows.Forms.ColumnHeader, System.Windows.Forms.ColumnHeader)
@@ -23,7 +23,7 @@ Partial Class frmMain
         Me.ColumnHeader22 = CType(New System.Windows.Forms.ColumnHeader, System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader31 = CType(New System.Windows.Forms.ColumnHeader, System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader41 = CType(New System.Windows.Forms.ColumnHeader, System.Windows.Forms.ColumnHeader)
-        Me.tabViewer = New System.Windows.Forms.ImageList(Me.components)
+        Me.ComputerListImages = New System.Windows.Forms.ImageList(Me.components)
         Me.Panel3 = New System.Windows.Forms.Panel
         Me.topPanel = New DevComponents.DotNetBar.ItemPanel
         Me.PictureBox3 = New System.Windows.Forms.PictureBox
@@ -61,11 +61,11 @@ Partial Class frmMain
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'tabControl
+        'ComputerList
         '
-        Me.tabControl.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader8, Me.ColumnHeader12, Me.ColumnHeader25, Me.ColumnHeader20, Me.ColumnHeader22, Me.ColumnHeader31, Me.ColumnHeader41})
-        Me.tabControl.Dock = System.Windows.Forms.DockStyle.Left
-        Me.tabControl.FullRowSelect = True
+        Me.ComputerList.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader8, Me.ColumnHeader12, Me.ColumnHeader25, Me.ColumnHeader20, Me.ColumnHeader22, Me.ColumnHeader31, Me.ColumnHeader41})
+        Me.ComputerList.Dock = System.Windows.Forms.DockStyle.Left
+        Me.ComputerList.FullRowSelect = True
         ListViewGroup9.Header = "General information"
         ListViewGroup9.Name = "ListViewGroup2"
         ListViewGroup10.Header = "Network information"
@@ -74,16 +74,16 @@ Partial Class frmMain
         ListViewGroup11.Name = "ListViewGroup4"
         ListViewGroup12.Header = "Switch Information"
         ListViewGroup12.Name = "ListViewGroup5"
-        Me.tabControl.Groups.AddRange(New System.Windows.Forms.ListViewGroup() {ListViewGroup9, ListViewGroup10, ListViewGroup11, ListViewGroup12})
-        Me.tabControl.HideSelection = False
-        Me.tabControl.LargeImageList = Me.tabViewer
-        Me.tabControl.Location = New System.Drawing.Point(0, 0)
-        Me.tabControl.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.tabControl.MultiSelect = False
-        Me.tabControl.Name = "tabControl"
-        Me.tabControl.Size = New System.Drawing.Size(516, 372)
-        Me.tabControl.TabIndex = 70
-        Me.tabControl.UseCompatibleStateImageBehavior = False
+        Me.ComputerList.Groups.AddRange(New System.Windows.Forms.ListViewGroup() {ListViewGroup9, ListViewGroup10, ListViewGroup11, ListViewGroup12})
+        Me.ComputerList.HideSelection = False
+        Me.ComputerList.LargeImageList = Me.ComputerListImages
+        Me.ComputerList.Location = New System.Drawing.Point(0, 0)
+        Me.ComputerList.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.ComputerList.MultiSelect = False
+        Me.ComputerList.Name = "ComputerList"
+        Me.ComputerList.Size = New System.Drawing.Size(516, 372)
+        Me.ComputerList.TabIndex = 70
+        Me.ComputerList.UseCompatibleStateImageBehavior = False
         '
         'ColumnHeader1
         '
@@ -122,16 +122,16 @@ Partial Class frmMain
         '
         Me.ColumnHeader41.Text = "Manufacturer email"
         '
-        'tabViewer
+        'ComputerListImages
         '
-        Me.tabViewer.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
-        Me.tabViewer.ImageSize = New System.Drawing.Size(32, 32)
-        Me.tabViewer.TransparentColor = System.Drawing.Color.Transparent
+        Me.ComputerListImages.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
+        Me.ComputerListImages.ImageSize = New System.Drawing.Size(32, 32)
+        Me.ComputerListImages.TransparentColor = System.Drawing.Color.Transparent
         '
         'Panel3
         '
         Me.Panel3.Controls.Add(Me.topPanel)
-        Me.Panel3.Controls.Add(Me.tabControl)
+        Me.Panel3.Controls.Add(Me.ComputerList)
         Me.Panel3.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel3.Location = New System.Drawing.Point(0, 0)
         Me.Panel3.Name = "Panel3"
@@ -169,8 +169,8 @@ Partial Class frmMain
         '
         'ccbFilters
         '
-        ComputerProperty1.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.ccbFilters.CheckBoxProperties = ComputerProperty1
+        CheckBoxProperties1.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.ccbFilters.CheckBoxProperties = CheckBoxProperties1
         Me.ccbFilters.Cursor = System.Windows.Forms.Cursors.Default
         Me.ccbFilters.DisplayMemberSingleItem = ""
         Me.ccbFilters.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
@@ -463,7 +463,7 @@ Partial Class frmMain
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents tabControl As System.Windows.Forms.ListView
+    Friend WithEvents ComputerList As System.Windows.Forms.ListView
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
@@ -473,7 +473,7 @@ Partial Class frmMain
     Friend WithEvents ColumnHeader25 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader31 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader41 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents tabViewer As System.Windows.Forms.ImageList
+    Friend WithEvents ComputerListImages As System.Windows.Forms.ImageList
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents topPanel As DevComponents.DotNetBar.ItemPanel
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox

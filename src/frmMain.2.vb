@@ -61,7 +61,7 @@ Partial Class frmMain
         W8MPCL.DotNetBarColorSchemeType.SetDotNetBarColorSchemeStyle(New DevComponents.DotNetBar.StyleManager())
         ' Only these three commands are passed to the list view's context menu, in this order.
         menuItems = New DevComponents.DotNetBar.ButtonItem() {ButtonItem30, ButtonItem2, ButtonItem8}
-        contextMenu = New W8MPCL.CreateDevContextMenu(tabControl, topPanel, Nothing, menuItems)
+        contextMenu = New W8MPCL.CreateDevContextMenu(ComputerList, topPanel, Nothing, menuItems)
         contextMenu.ContextMenuFromItemPanelForListViewItem()
         helpText = ""
         BalloonTip1.SetBalloonCaption(PictureBox3, "")

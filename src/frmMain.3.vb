@@ -191,7 +191,7 @@ Partial Public Class frmMain
         Dim ClickedButtonItem As ButtonItem = CType(sender, ButtonItem)
         cStr_SystemItemName = ClickedButtonItem.Text
         cStr_SystemItemCLASSID = ClickedButtonItem.Name
-        tabControl.Items.Add(cStr_SystemItemCLASSID, cStr_SystemItemName, -1)
+        ComputerList.Items.Add(cStr_SystemItemCLASSID, cStr_SystemItemName, -1)
     End Sub
 
 End Class

@@ -17,7 +17,7 @@ Public Class CategoryMenuTests
                           "System Error Log"},
                          form.ButtonItem4.SubItems.Select(Function(item) item.Text))
             CType(form.ButtonItem4.SubItems.Single(Function(item) item.Text = "Printer"), DevComponents.DotNetBar.ButtonItem).PerformClick()
-            Dim row As ListViewItem = Assert.Single(form.tabControl.Items.Cast(Of ListViewItem)())
+            Dim row As ListViewItem = Assert.Single(form.ComputerList.Items.Cast(Of ListViewItem)())
             Assert.Equal("Printer", row.Text)
             Assert.Equal("c74f92531abe641b2ae079ac81fbe2975", row.Name)
         End Using

@@ -6,9 +6,9 @@ Public Class FrmMainTests
     <Fact>
     Public Sub NewFormHoldsTheDesignedControlsWithTheirPlaceholderArt()
         Using form As New frmMain()
-            Assert.Equal(9, form.tabControl.Columns.Count)
-            Assert.Equal("Host name", form.tabControl.Columns(0).Text)
-            Assert.Same(form.tabControl, form.Panel3.Controls("tabControl"))
+            Assert.Equal(9, form.ComputerList.Columns.Count)
+            Assert.Equal("Host name", form.ComputerList.Columns(0).Text)
+            Assert.Same(form.ComputerList, form.Panel3.Controls("ComputerList"))
             Assert.Equal(10, form.topPanel.Items.Count)
             Assert.Same(form.ccbFilters, form.ContainerControlItem1.Control)
             Assert.Equal(9, form.GroupBox1.Controls.Count)

@@ -22,7 +22,7 @@ Public Class WindowSetupTests
             Assert.Equal({True, False, False}, form.ccbFilters.CheckBoxItems.Select(Function(box) box.Checked))
             Assert.True(CBool(GetType(frmMain).GetField("bFormLoaded", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)))
             Assert.Equal({"Framing", "Refresh", "Remove"},
-                         form.tabControl.ContextMenuStrip.Items.Cast(Of ToolStripItem)().Select(Function(item) item.Text))
+                         form.ComputerList.ContextMenuStrip.Items.Cast(Of ToolStripItem)().Select(Function(item) item.Text))
         End Using
     End Sub
 
