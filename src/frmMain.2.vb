@@ -48,7 +48,6 @@ Partial Class frmMain
     Friend WithEvents balShowOutput As DevComponents.DotNetBar.BalloonTip
 
     Private Sub frmMain_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        Dim helpText As String
         Dim menuItems As DevComponents.DotNetBar.ButtonItem()
         Dim contextMenu As W8MPCL.CreateDevContextMenu
         Me.Text = My.Application.Info.Title & "" & My.Application.Info.Version.Major & "" & My.Application.Info.Version.Minor
@@ -63,9 +62,8 @@ Partial Class frmMain
         menuItems = New DevComponents.DotNetBar.ButtonItem() {ButtonItem30, ButtonItem2, ButtonItem8}
         contextMenu = New W8MPCL.CreateDevContextMenu(ComputerList, topPanel, Nothing, menuItems)
         contextMenu.ContextMenuFromItemPanelForListViewItem()
-        helpText = ""
         BalloonTip1.SetBalloonCaption(PictureBox3, "")
-        BalloonTip1.SetBalloonText(PictureBox3, helpText)
+        BalloonTip1.SetBalloonText(PictureBox3, "")
         ' Added once per form instance, because Load runs once for each form.
         AddHandler BalloonTip1.BalloonDisplaying, AddressOf W8MPCL.ShowHelpTip.BalloonTip_BalloonDisplaying
         ' Long location names are cut off with an ellipsis instead of overflowing the check box.
